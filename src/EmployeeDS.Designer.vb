@@ -423,6 +423,20 @@ Partial Public Class EmployeeDS
         Return type
     End Function
     
+    Public Delegate Sub ATTENDANCELOGSRowChangeEventHandler(ByVal sender As Object, ByVal e As ATTENDANCELOGSRowChangeEvent)
+    
+    Public Delegate Sub BRANCHRowChangeEventHandler(ByVal sender As Object, ByVal e As BRANCHRowChangeEvent)
+    
+    Public Delegate Sub DEPARTMENTRowChangeEventHandler(ByVal sender As Object, ByVal e As DEPARTMENTRowChangeEvent)
+    
+    Public Delegate Sub DESIGNATIONRowChangeEventHandler(ByVal sender As Object, ByVal e As DESIGNATIONRowChangeEvent)
+    
+    Public Delegate Sub EMPLOYEESRowChangeEventHandler(ByVal sender As Object, ByVal e As EMPLOYEESRowChangeEvent)
+    
+    Public Delegate Sub LOGINRowChangeEventHandler(ByVal sender As Object, ByVal e As LOGINRowChangeEvent)
+    
+    Public Delegate Sub SHIFTTIMERowChangeEventHandler(ByVal sender As Object, ByVal e As SHIFTTIMERowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
