@@ -3,11 +3,14 @@ Imports Mono.Data.Sqlite
 Imports Xunit
 
 ' Makes EmployeeData.mdb in a temporary folder from src/Data/EmployeeData.sql, points
-' JET_DATA_SOURCE at it and opens the shared connection once, as the program does.
+' JET_DATA_SOURCE at it and opens the shared connection once, as the program does. The
+' folder is deleted once the tests have run.
 Public Class EmployeeDatabase
+    Implements IDisposable
+
+    Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
 
     Public Sub New()
-        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         System.IO.Directory.CreateDirectory(folder)
         Dim file As String = Path.Combine(folder, "EmployeeData.mdb")
         Using sqlite As New SqliteConnection("Data Source=" & file)
@@ -25,6 +28,10 @@ Public Class EmployeeDatabase
         End Using
         Environment.SetEnvironmentVariable("JET_DATA_SOURCE", file)
         db_connection_open()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        System.IO.Directory.Delete(folder, True)
     End Sub
 
 End Class
